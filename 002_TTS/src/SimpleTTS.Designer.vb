@@ -1752,4 +1752,55 @@ Partial Class SimpleTTS
 
     End Sub
 
+    Friend WithEvents AddCommentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdvancedSystemOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BoldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckAvailableVoicesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckForCortanaVoicesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseEmphasizeTagToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseNumberDigitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClosePitchToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseReadingSpeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseSpellWordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseVolumeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CopyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CortanaReg As System.Windows.Forms.TextBox
+    Friend WithEvents CutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FindAndReplaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertEmphasizeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertImageToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertSilenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InterpretAsFranctionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InterpretAsNumberDigitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItalicToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pitch2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Pitch2ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PitchhigherlowerVoiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedoCtrlYToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegularnormalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReviewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SSMLOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetVolumeTo100ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetVolumeTo80ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeakToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpellCheckerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpellItToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpellWordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StrikeThroughToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextFormatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UnderlineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoCtrlZToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VolumeincreaseOrDecreaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnPageSetup As System.Windows.Forms.Button
+    Friend WithEvents cortana_panel As System.Windows.Forms.Panel
+    Friend WithEvents reopenLastEbook As System.Windows.Forms.CheckBox
 End Class

@@ -34,4 +34,76 @@ Partial Public Class SimpleTTS
         End If
         MyBase.Dispose(disposing)
     End Sub
+    ''' <summary>
+    ''' One entry of the document history, as OpenHistory reads it.
+    ''' </summary>
+    Structure recentDocuments
+        Dim documentFullpath As String
+        Dim documentFilename As String
+        Dim documentIndex As Integer()
+    End Structure
+
+    Sub freeMem()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+
+    ''' <summary>
+    ''' Opens path into ReadText: an .rtf as rich text, any other file as plain text.
+    ''' </summary>
+    Sub OpenDocument(ByVal path As String)
+        On Error GoTo OpenError
+        If LCase(IO.Path.GetExtension(path)) = ".rtf" Then
+            ReadText.LoadFile(path, RichTextBoxStreamType.RichText)
+        Else
+            ReadText.LoadFile(path, RichTextBoxStreamType.PlainText)
+        End If
+        Exit Sub
+OpenError:
+        ErrorHandling("OpenDocument")
+    End Sub
+
+    Private Sub HistoryRecentDocuments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OpenDocument(CStr(CType(sender, ToolStripMenuItem).Tag))
+    End Sub
+
+    Private Sub InsertEmph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SSMLOptions("Emph")
+    End Sub
+
+    ''' <summary>
+    ''' Replaces every occurrence of find in ReadText and says how many in a message titled caption.
+    ''' </summary>
+    Public Sub ReplaceAll(ByVal find As String, ByVal replace As String, ByVal caption As String)
+        Dim count As Integer = 0
+        Dim position As Integer = ReadText.Text.IndexOf(find, StringComparison.Ordinal)
+        While position >= 0
+            ReadText.Select(position, find.Length)
+            ReadText.SelectedText = replace
+            count += 1
+            position = ReadText.Text.IndexOf(find, position + replace.Length, StringComparison.Ordinal)
+        End While
+        MsgBox(count & " occurrence(s) replaced.", MsgBoxStyle.Information, caption)
+    End Sub
+
+    ''' <summary>
+    ''' Selects and highlights the next occurrence of find after the selection, starting again at the
+    ''' top after the last one.
+    ''' </summary>
+    Public Sub Findnext(ByVal find As String)
+        Dim position As Integer = ReadText.Text.IndexOf(find, ReadText.SelectionStart + ReadText.SelectionLength, StringComparison.Ordinal)
+        If position < 0 Then position = ReadText.Text.IndexOf(find, StringComparison.Ordinal)
+        If position < 0 Then
+            MsgBox("""" & find & """ was not found.", MsgBoxStyle.Information, "Find")
+            Exit Sub
+        End If
+        ReadText.Select(position, find.Length)
+        ReadText.SelectionBackColor = Color.Yellow
+        ReadText.ScrollToCaret()
+    End Sub
+
+    Private Sub FindCtrlFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindCtrlFToolStripMenuItem.Click
+        Dim finder As New FindAndReplace
+        finder.Show()
+    End Sub
 End Class

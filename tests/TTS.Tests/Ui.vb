@@ -1,0 +1,72 @@
+Imports System.Collections.Concurrent
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+''' <summary>
+''' Runs the tests' code on one thread, as the program runs its window, and answers the modal
+''' dialogs that the code opens.
+''' </summary>
+Module Ui
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private ReadOnly uiThread As Thread = StartThread()
+
+    Private Function StartThread() As Thread
+        Dim runner As New Thread(Sub()
+                                     For Each item As Action In work.GetConsumingEnumerable()
+                                         item()
+                                     Next
+                                 End Sub)
+        runner.IsBackground = True
+        runner.SetApartmentState(ApartmentState.STA)
+        runner.Start()
+        Return runner
+    End Function
+
+    ''' <summary>
+    ''' The program's main form, its default instance, shown.
+    ''' </summary>
+    Function MainForm() As TTS.SimpleTTS
+        Dim form As TTS.SimpleTTS = Global.TTS.My.MyProject.Forms.SimpleTTS
+        form.Show()
+        Return form
+    End Function
+
+    Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim
+            work.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         End Try
+                         done.Set()
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Runs action, closes each modal dialog that it opens and gives back their texts, each as
+    ''' "caption: message".
+    ''' </summary>
+    Function Answer(ByVal action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                                       Dim message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                       seen.Add(dialog.Text & ": " & If(message Is Nothing, "", CStr(message.GetValue(dialog))))
+                                       dialog.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return seen
+    End Function
+End Module
