@@ -67,8 +67,80 @@ OpenError:
         OpenDocument(CStr(CType(sender, ToolStripMenuItem).Tag))
     End Sub
 
-    Private Sub InsertEmph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsertEmph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertEmphasizeToolStripMenuItem.Click
         SSMLOptions("Emph")
+    End Sub
+
+    Private Sub CloseEmph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseEmph.Click, CloseEmphasizeTagToolStripMenuItem.Click
+        SSMLOptions("CloseEmph")
+    End Sub
+
+    Private Sub InsertSilence_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertSilence.Click, InsertAPauseOf500MmsToolStripMenuItem.Click
+        SSMLOptions("Silence")
+    End Sub
+
+    Private Sub btnSpellIt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpellIt.Click, SpellWordsToolStripMenuItem1.Click
+        SSMLOptions("Spell")
+    End Sub
+
+    Private Sub btnCloseSPellIt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseSPellIt.Click, CloseSpellWordsToolStripMenuItem1.Click
+        SSMLOptions("CloseSpell")
+    End Sub
+
+    Private Sub InCreaseVolume80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InCreaseVolume80.Click, VToolStripMenuItem.Click
+        SSMLOptions("Volume80")
+    End Sub
+
+    Private Sub IncreaseVolume100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncreaseVolume100.Click, VolumeLevel100ToolStripMenuItem.Click
+        SSMLOptions("Volume100")
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click, CloseVolumeTagToolStripMenuItem.Click
+        SSMLOptions("CloseVolume")
+    End Sub
+
+    Private Sub SetPitchPlus2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetPitchPlus2.Click, PitchVoice2higherToneToolStripMenuItem.Click
+        SSMLOptions("Pitch +2")
+    End Sub
+
+    Private Sub SetPitchMin2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetPitchMin2.Click, PToolStripMenuItem.Click
+        SSMLOptions("Pitch -2")
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click, ClosePitchTagToolStripMenuItem.Click
+        SSMLOptions("Close pitch")
+    End Sub
+
+    Private Sub ReadFaster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadFaster.Click, ReadFasterToolStripMenuItem.Click
+        SSMLOptions("Read faster")
+    End Sub
+
+    Private Sub btnReadSlower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadSlower.Click, ReadSlowerToolStripMenuItem.Click
+        SSMLOptions("Read slower")
+    End Sub
+
+    Private Sub ReadFasterClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadFasterClose.Click
+        SSMLOptions("Close rate")
+    End Sub
+
+    Private Sub InterpretAsNumberlikeSaying911ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InterpretAsNumberlikeSaying911ToolStripMenuItem.Click
+        SSMLOptions("Say-as number")
+    End Sub
+
+    Private Sub InterpretAsFractionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InterpretAsFractionToolStripMenuItem.Click
+        SSMLOptions("Say-as fraction")
+    End Sub
+
+    Private Sub CloseInterpretAsNumberToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseInterpretAsNumberToolStripMenuItem.Click, CloseInterpretAsFractionToolStripMenuItem.Click
+        SSMLOptions("Close say-as")
+    End Sub
+
+    Private Sub ProsodyCountourMakeTheVoiceSoundsLikeAVariationsOfToneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProsodyCountourMakeTheVoiceSoundsLikeAVariationsOfToneToolStripMenuItem.Click
+        SSMLOptions("Prosody contour")
+    End Sub
+
+    Private Sub CloseProsopdyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseProsopdyToolStripMenuItem.Click
+        SSMLOptions("Close prosopdy")
     End Sub
 
     ''' <summary>
