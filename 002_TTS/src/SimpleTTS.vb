@@ -178,4 +178,82 @@ OpenError:
         Dim finder As New FindAndReplace
         finder.Show()
     End Sub
+    Private Sub SimpleTTS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim voices As SpObjectTokens = vox.GetVoices("", "")
+        For index As Integer = 0 To voices.Count - 1
+            cmbVoices.Items.Add(voices.Item(index).GetDescription())
+        Next
+        If cmbVoices.Items.Count > 0 Then cmbVoices.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' Silences the voice and has TTSTest build it anew with the voice chosen in cmbVoices.
+    ''' </summary>
+    Sub ChooseVoice()
+        vox.Speak("", SpeechVoiceSpeakFlags.SVSFPurgeBeforeSpeak)
+        vox = Nothing
+        TTSTest()
+    End Sub
+
+    Private Sub StartTalking_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartTalking.Click
+        On Error GoTo SpeakError
+        ChooseVoice()
+        vox.Speak(ReadText.Text, SpeechVoiceSpeakFlags.SVSFlagsAsync)
+        stopwatch1.Start()
+        Exit Sub
+SpeakError:
+        ErrorHandling("StartTalking_Click")
+    End Sub
+
+    Private Sub InsertPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertPause.Click
+        vox.Pause()
+    End Sub
+
+    Private Sub ResumeVoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResumeVoice.Click
+        vox.Resume()
+    End Sub
+
+    Private Sub StopVoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopVoice.Click
+        vox.Speak("", SpeechVoiceSpeakFlags.SVSFPurgeBeforeSpeak)
+        stopwatch1.Stop()
+        kitchenTimer()
+    End Sub
+
+    Private Sub SpeakSelectedText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeakSelectedText.Click
+        On Error GoTo SpeakError
+        ChooseVoice()
+        vox.Speak(ReadText.SelectedText, SpeechVoiceSpeakFlags.SVSFlagsAsync)
+        returnfromReadingSelectedText()
+        Exit Sub
+SpeakError:
+        ErrorHandling("SpeakSelectedText_Click")
+    End Sub
+
+    Private Sub ReadText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadText.Click
+        My.Settings.strPosition = ReadText.SelectionStart
+    End Sub
+
+    Private Sub StartFromCursor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartFromCursor.Click
+        On Error GoTo SpeakError
+        ChooseVoice()
+        vox.Speak(ReadText.Text.Substring(ReadText.SelectionStart), SpeechVoiceSpeakFlags.SVSFlagsAsync)
+        Exit Sub
+SpeakError:
+        ErrorHandling("StartFromCursor_Click")
+    End Sub
+
+    Private Sub SpeakToFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeakToFile.Click
+        On Error GoTo SpeakError
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ChooseVoice()
+        Dim wave As New SpFileStream
+        wave.Open(SaveFileDialog1.FileName, SpeechStreamFileMode.SSFMCreateForWrite)
+        vox.AudioOutputStream = wave
+        vox.Speak(ReadText.Text, SpeechVoiceSpeakFlags.SVSFDefault)
+        wave.Close()
+        vox.AudioOutputStream = Nothing
+        Exit Sub
+SpeakError:
+        ErrorHandling("SpeakToFile_Click")
+    End Sub
 End Class

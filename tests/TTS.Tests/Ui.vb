@@ -48,17 +48,21 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs action, closes each modal dialog that it opens and gives back their texts, each as
-    ''' "caption: message".
+    ''' Runs action, answers each modal dialog that it opens with reply and gives back their texts,
+    ''' each as "caption: message".
     ''' </summary>
-    Function Answer(ByVal action As Action) As List(Of String)
+    Function Answer(ByVal action As Action, Optional ByVal reply As DialogResult = DialogResult.Cancel) As List(Of String)
         Dim seen As New List(Of String)
         Dim timer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
                                        Dim message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                        seen.Add(dialog.Text & ": " & If(message Is Nothing, "", CStr(message.GetValue(dialog))))
-                                       dialog.Close()
+                                       If reply = DialogResult.OK AndAlso dialog.AcceptButton IsNot Nothing Then
+                                           dialog.AcceptButton.PerformClick()
+                                       Else
+                                           dialog.DialogResult = reply
+                                       End If
                                    Next
                                End Sub
         timer.Start()
