@@ -53,11 +53,9 @@ Partial Public Class SimpleTTS
     ''' </summary>
     Sub OpenDocument(ByVal path As String)
         On Error GoTo OpenError
-        If LCase(IO.Path.GetExtension(path)) = ".rtf" Then
-            ReadText.LoadFile(path, RichTextBoxStreamType.RichText)
-        Else
-            ReadText.LoadFile(path, RichTextBoxStreamType.PlainText)
-        End If
+        Dim document As IO.Stream = IO.File.OpenRead(path)
+        ReadText.LoadFile(document, DocumentType(path))
+        document.Close()
         Exit Sub
 OpenError:
         ErrorHandling("OpenDocument")
@@ -184,6 +182,8 @@ OpenError:
             cmbVoices.Items.Add(voices.Item(index).GetDescription())
         Next
         If cmbVoices.Items.Count > 0 Then cmbVoices.SelectedIndex = 0
+        display_recent_histroy()
+        OpenHistory()
     End Sub
 
     ''' <summary>
@@ -255,5 +255,88 @@ SpeakError:
         Exit Sub
 SpeakError:
         ErrorHandling("SpeakToFile_Click")
+    End Sub
+    Function DocumentType(ByVal path As String) As RichTextBoxStreamType
+        If LCase(IO.Path.GetExtension(path)) = ".rtf" Then Return RichTextBoxStreamType.RichText
+        Return RichTextBoxStreamType.PlainText
+    End Function
+
+    Private Sub LoadFromTextFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadFromTextFileToolStripMenuItem.Click
+        If flTxtFile.ShowDialog() <> DialogResult.OK Then Exit Sub
+        OpenDocument(flTxtFile.FileName)
+        If Not My.Settings.history.Contains(flTxtFile.FileName) Then
+            My.Settings.history.Add(flTxtFile.FileName)
+            ' Assigned back so that the settings know the list has changed and save it.
+            My.Settings.history = My.Settings.history
+            My.Settings.Save()
+            add_recent_document(flTxtFile.FileName)
+        End If
+    End Sub
+
+    Private Sub ListBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.Click
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
+        OpenDocument(My.Settings.history(CInt(Split(CStr(ListBox1.SelectedItem), ";")(0))))
+    End Sub
+
+    Private Sub ClearHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearHistory.Click
+        My.Settings.history.Clear()
+        My.Settings.history = My.Settings.history
+        My.Settings.Save()
+        HistoryRecentDocuments.DropDownItems.Clear()
+        ListBox1.Items.Clear()
+    End Sub
+
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+        ReadText.Clear()
+    End Sub
+
+    Private Sub SaveTextFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveTextFileToolStripMenuItem.Click
+        On Error GoTo SaveError
+        Dim saveDocument As New SaveFileDialog
+        saveDocument.Filter = "Text documents (*.txt)|*.txt|Rich text documents (*.rtf)|*.rtf|All files (*.*)|*.*"
+        If saveDocument.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ReadText.SaveFile(saveDocument.FileName, DocumentType(saveDocument.FileName))
+        Exit Sub
+SaveError:
+        ErrorHandling("SaveTextFileToolStripMenuItem_Click")
+    End Sub
+
+    ''' <summary>
+    ''' Bookmarks read "position;line", the caret position and the line it stands in.
+    ''' </summary>
+    Private Sub InsertBookmarkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertBookmarkToolStripMenuItem.Click, BookmarkToolStripMenuItem.Click
+        Dim position As Integer = ReadText.SelectionStart
+        Dim line As Integer = ReadText.GetLineFromCharIndex(position)
+        BookMarks.Items.Add(CStr(position) & ";" & If(line < ReadText.Lines.Length, ReadText.Lines(line), ""))
+    End Sub
+
+    Private Sub BookMarks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BookMarks.Click
+        If BookMarks.SelectedItem Is Nothing Then Exit Sub
+        ReadText.Select(CInt(Split(CStr(BookMarks.SelectedItem), ";")(0)), 0)
+        ReadText.ScrollToCaret()
+    End Sub
+
+    Private Sub ClearAllBookmarksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearAllBookmarksToolStripMenuItem.Click
+        BookMarks.Items.Clear()
+    End Sub
+
+    Private Sub HideShowBookmarksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HideShowBookmarksToolStripMenuItem.Click
+        BookMarks.Visible = Not BookMarks.Visible
+    End Sub
+
+    Private Sub CenterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CenterToolStripMenuItem.Click
+        ReadText.SelectionAlignment = HorizontalAlignment.Center
+    End Sub
+
+    Private Sub TextAlignLeftToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextAlignLeftToolStripMenuItem.Click
+        ReadText.SelectionAlignment = HorizontalAlignment.Left
+    End Sub
+
+    Private Sub TextAlignRightToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextAlignRightToolStripMenuItem.Click
+        ReadText.SelectionAlignment = HorizontalAlignment.Right
+    End Sub
+
+    Private Sub ChangeFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFont.Click, ChangeFontToolStripMenuItem.Click
+        If FontDialog1.ShowDialog() = DialogResult.OK Then ReadText.SelectionFont = FontDialog1.Font
     End Sub
 End Class

@@ -51,13 +51,17 @@ Module Ui
     ''' Runs action, answers each modal dialog that it opens with reply and gives back their texts,
     ''' each as "caption: message".
     ''' </summary>
-    Function Answer(ByVal action As Action, Optional ByVal reply As DialogResult = DialogResult.Cancel) As List(Of String)
+    Function Answer(ByVal action As Action, Optional ByVal reply As DialogResult = DialogResult.Cancel, Optional ByVal fileName As String = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Dim timer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
                                        Dim message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                        seen.Add(dialog.Text & ": " & If(message Is Nothing, "", CStr(message.GetValue(dialog))))
+                                       If fileName IsNot Nothing Then
+                                           ' A file dialog's name box is its one editable combo box.
+                                           AllControls(dialog).OfType(Of ComboBox).First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                       End If
                                        If reply = DialogResult.OK AndAlso dialog.AcceptButton IsNot Nothing Then
                                            dialog.AcceptButton.PerformClick()
                                        Else
@@ -72,5 +76,9 @@ Module Ui
             timer.Dispose()
         End Try
         Return seen
+    End Function
+
+    Private Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(child) {child}.Concat(AllControls(child)))
     End Function
 End Module
