@@ -339,4 +339,41 @@ SaveError:
     Private Sub ChangeFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFont.Click, ChangeFontToolStripMenuItem.Click
         If FontDialog1.ShowDialog() = DialogResult.OK Then ReadText.SelectionFont = FontDialog1.Font
     End Sub
+    ''' <summary>
+    ''' The character that the next printed page starts at.
+    ''' </summary>
+    Public checkPrint As Integer
+
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
+        On Error GoTo PrintError
+        PageSetupDialog1.ShowDialog()
+        Exit Sub
+PrintError:
+        ErrorHandling("PrintToolStripMenuItem_Click")
+    End Sub
+
+    Private Sub PreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewToolStripMenuItem.Click, btnPrintPreview.Click
+        On Error GoTo PrintError
+        PrintPreviewDialog.ShowDialog()
+        Exit Sub
+PrintError:
+        ErrorHandling("PreviewToolStripMenuItem_Click")
+    End Sub
+
+    Private Sub PrintDocumentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintDocumentToolStripMenuItem.Click, btnPrint.Click
+        On Error GoTo PrintError
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
+        Exit Sub
+PrintError:
+        ErrorHandling("PrintDocumentToolStripMenuItem_Click")
+    End Sub
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        checkPrint = 0
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        checkPrint = ReadText.Print(checkPrint, ReadText.TextLength, e)
+        e.HasMorePages = checkPrint < ReadText.TextLength
+    End Sub
 End Class
