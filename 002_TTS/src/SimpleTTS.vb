@@ -376,4 +376,52 @@ PrintError:
         checkPrint = ReadText.Print(checkPrint, ReadText.TextLength, e)
         e.HasMorePages = checkPrint < ReadText.TextLength
     End Sub
+    Private Sub About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles About.Click
+        MsgBox("TTS, a text-to-speech editor" & vbCr & vbCr & "Version " & softwareVersion, MsgBoxStyle.Information, "About")
+    End Sub
+
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
+        MsgBox("Open a document or type your text in the editor, choose a voice and click Speak." & vbCr & vbCr &
+               "Pause, Resume and Stop control the reading; Speak selected text, Speak from Cursor and Speak to File read part of the text or write it to a WAV file." & vbCr & vbCr &
+               "The SSML buttons and the SSML options menu put speech tags around the selected text." & vbCr & vbCr &
+               "The File menu opens, saves and prints documents and keeps the recent ones.", MsgBoxStyle.Information, "Help")
+    End Sub
+
+    ''' <summary>
+    ''' Compares the version that the update address gives with softwareVersion.
+    ''' </summary>
+    Private Sub CheckForSoftwareUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForSoftwareUpdatesToolStripMenuItem.Click
+        Dim newest As String
+        Try
+            newest = New Net.WebClient().DownloadString(My.Settings.updateAddress).Trim()
+        Catch ex As Exception
+            MsgBox("The update address cannot be read: " & ex.Message, MsgBoxStyle.Exclamation, "Software updates")
+            Exit Sub
+        End Try
+        If Val(newest) > Val(softwareVersion) Then
+            MsgBox("A newer version, " & newest & ", is out.", MsgBoxStyle.Information, "Software updates")
+        Else
+            MsgBox("This version, " & softwareVersion & ", is up to date.", MsgBoxStyle.Information, "Software updates")
+        End If
+    End Sub
+
+    Private Sub CheckForTTSBooksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForTTSBooksToolStripMenuItem.Click
+        On Error GoTo BrowserError
+        Process.Start(My.Settings.booksAddress)
+        Exit Sub
+BrowserError:
+        ErrorHandling("CheckForTTSBooksToolStripMenuItem_Click")
+    End Sub
+
+    Private Sub TTSBooksAndMore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TTSBooksAndMore.Click
+        On Error GoTo BrowserError
+        Process.Start(My.Settings.booksAndMoreAddress)
+        Exit Sub
+BrowserError:
+        ErrorHandling("TTSBooksAndMore_Click")
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
 End Class

@@ -1,0 +1,38 @@
+Imports System.IO
+
+Public Class UpdateCheckTests
+
+    Private Shared Function Check(ByVal address As String) As List(Of String)
+        Dim form = Ui.MainForm()
+        Global.TTS.My.MySettings.Default.updateAddress = address
+        Return Ui.Answer(AddressOf form.CheckForSoftwareUpdatesToolStripMenuItem.PerformClick)
+    End Function
+
+    ''' <summary>
+    ''' The file: address of a version file that says version.
+    ''' </summary>
+    Private Shared Function Served(ByVal version As String) As String
+        Dim versionFile = Path.Combine(Path.GetTempPath(), "version.txt")
+        File.WriteAllText(versionFile, version & vbLf)
+        Return New Uri(versionFile).AbsoluteUri
+    End Function
+
+    <Fact>
+    Public Sub ANewerVersionIsReported()
+        Ui.Run(Sub() Assert.Equal({"Software updates: A newer version, 1.41, is out."}, Check(Served("1.41"))))
+    End Sub
+
+    <Fact>
+    Public Sub TheSameVersionIsUpToDate()
+        Ui.Run(Sub() Assert.Equal({"Software updates: This version, 1.40, is up to date."}, Check(Served("1.40"))))
+    End Sub
+
+    <Fact>
+    Public Sub AnUnreadableAddressIsReported()
+        Ui.Run(Sub()
+                   Dim seen = Check(New Uri(Path.Combine(Path.GetTempPath(), "no-such-version.txt")).AbsoluteUri)
+                   Assert.Single(seen)
+                   Assert.StartsWith("Software updates: The update address cannot be read: ", seen(0))
+               End Sub)
+    End Sub
+End Class
