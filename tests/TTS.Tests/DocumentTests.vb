@@ -8,10 +8,6 @@ Public Class DocumentTests
         Return path
     End Function
 
-    Private Shared Sub Click(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub OpeningADocumentShowsItAndKeepsItOnceInTheHistory()
         Ui.Run(Sub()
@@ -39,7 +35,7 @@ Public Class DocumentTests
                    form.OpenHistory()
                    Assert.Equal({"0;first.txt", "1;second.txt"}, form.ListBox1.Items.Cast(Of String))
                    form.ListBox1.SelectedIndex = 1
-                   Click(form.ListBox1)
+                   Ui.Click(form.ListBox1)
                    Assert.Equal("second", form.ReadText.Text)
                End Sub)
     End Sub
@@ -114,8 +110,26 @@ Public Class DocumentTests
                    Assert.Equal({"14;second line"}, form.BookMarks.Items.Cast(Of String))
                    form.ReadText.Select(0, 0)
                    form.BookMarks.SelectedIndex = 0
-                   Click(form.BookMarks)
+                   Ui.Click(form.BookMarks)
                    Assert.Equal(14, form.ReadText.SelectionStart)
+                   Dim shown = form.BookMarks.Visible
+                   form.HideShowBookmarksToolStripMenuItem.PerformClick()
+                   Assert.NotEqual(shown, form.BookMarks.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheAlignmentItemsAlignTheSelectedParagraph()
+        Ui.Run(Sub()
+                   Dim form = Ui.MainForm()
+                   form.ReadText.Text = "a paragraph"
+                   form.ReadText.Select(2, 3)
+                   form.CenterToolStripMenuItem.PerformClick()
+                   Assert.Equal(HorizontalAlignment.Center, form.ReadText.SelectionAlignment)
+                   form.TextAlignRightToolStripMenuItem.PerformClick()
+                   Assert.Equal(HorizontalAlignment.Right, form.ReadText.SelectionAlignment)
+                   form.TextAlignLeftToolStripMenuItem.PerformClick()
+                   Assert.Equal(HorizontalAlignment.Left, form.ReadText.SelectionAlignment)
                End Sub)
     End Sub
 

@@ -17,6 +17,16 @@ Public Class FindAndReplaceTests
     End Sub
 
     <Fact>
+    Public Sub FindCtrlFOpensFindAndReplace()
+        Ui.Run(Sub()
+                   Dim form = Ui.MainForm()
+                   form.FindCtrlFToolStripMenuItem.PerformClick()
+                   Dim dialog = Application.OpenForms.OfType(Of TTS.FindAndReplace).Single()
+                   dialog.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FindnextWrapsToTheTop()
         Ui.Run(Sub()
                    Dim form = Ui.MainForm()

@@ -32,7 +32,7 @@ Public Class SpeechTests
                    Dim form = Ui.MainForm()
                    form.ReadText.Text = "hello world"
                    form.ReadText.Select(4, 0)
-                   GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.ReadText, {EventArgs.Empty})
+                   Ui.Click(form.ReadText)
                    form.ReadText.Select(6, 5)
                    form.SpeakSelectedText.PerformClick()
                    Assert.Equal(4, form.ReadText.SelectionStart)

@@ -78,6 +78,13 @@ Module Ui
         Return seen
     End Function
 
+    ''' <summary>
+    ''' Clicks a control that has no PerformClick, as the mouse would.
+    ''' </summary>
+    Sub Click(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     Private Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(child) {child}.Concat(AllControls(child)))
     End Function

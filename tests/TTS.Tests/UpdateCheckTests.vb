@@ -18,6 +18,16 @@ Public Class UpdateCheckTests
     End Function
 
     <Fact>
+    Public Sub AboutShowsTheVersion()
+        Ui.Run(Sub()
+                   Dim form = Ui.MainForm()
+                   Dim seen = Ui.Answer(AddressOf form.About.PerformClick)
+                   Assert.Single(seen)
+                   Assert.EndsWith("Version 1.40", seen(0))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ANewerVersionIsReported()
         Ui.Run(Sub() Assert.Equal({"Software updates: A newer version, 1.41, is out."}, Check(Served("1.41"))))
     End Sub
