@@ -34,6 +34,7 @@ Partial Public Class SimpleTTS
         End If
         MyBase.Dispose(disposing)
     End Sub
+
     ''' <summary>
     ''' One entry of the document history, as OpenHistory reads it.
     ''' </summary>
@@ -176,6 +177,7 @@ OpenError:
         Dim finder As New FindAndReplace
         finder.Show()
     End Sub
+
     Private Sub SimpleTTS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim voices As SpObjectTokens = vox.GetVoices("", "")
         For index As Integer = 0 To voices.Count - 1
@@ -256,6 +258,7 @@ SpeakError:
 SpeakError:
         ErrorHandling("SpeakToFile_Click")
     End Sub
+
     Function DocumentType(ByVal path As String) As RichTextBoxStreamType
         If LCase(IO.Path.GetExtension(path)) = ".rtf" Then Return RichTextBoxStreamType.RichText
         Return RichTextBoxStreamType.PlainText
@@ -266,11 +269,17 @@ SpeakError:
         OpenDocument(flTxtFile.FileName)
         If Not My.Settings.history.Contains(flTxtFile.FileName) Then
             My.Settings.history.Add(flTxtFile.FileName)
-            ' Assigned back so that the settings know the list has changed and save it.
-            My.Settings.history = My.Settings.history
-            My.Settings.Save()
+            SaveHistory()
             add_recent_document(flTxtFile.FileName)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Saves My.Settings.history; assigning it back lets the settings know that the list has changed.
+    ''' </summary>
+    Sub SaveHistory()
+        My.Settings.history = My.Settings.history
+        My.Settings.Save()
     End Sub
 
     Private Sub ListBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.Click
@@ -280,8 +289,7 @@ SpeakError:
 
     Private Sub ClearHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearHistory.Click
         My.Settings.history.Clear()
-        My.Settings.history = My.Settings.history
-        My.Settings.Save()
+        SaveHistory()
         HistoryRecentDocuments.DropDownItems.Clear()
         ListBox1.Items.Clear()
     End Sub
@@ -339,6 +347,7 @@ SaveError:
     Private Sub ChangeFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFont.Click, ChangeFontToolStripMenuItem.Click
         If FontDialog1.ShowDialog() = DialogResult.OK Then ReadText.SelectionFont = FontDialog1.Font
     End Sub
+
     ''' <summary>
     ''' The character that the next printed page starts at.
     ''' </summary>
@@ -376,6 +385,7 @@ PrintError:
         checkPrint = ReadText.Print(checkPrint, ReadText.TextLength, e)
         e.HasMorePages = checkPrint < ReadText.TextLength
     End Sub
+
     Private Sub About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles About.Click
         MsgBox("TTS, a text-to-speech editor" & vbCr & vbCr & "Version " & softwareVersion, MsgBoxStyle.Information, "About")
     End Sub
