@@ -4,7 +4,7 @@ Public Class UpdateCheckTests
 
     Private Shared Function Check(ByVal address As String) As List(Of String)
         Dim form = Ui.MainForm()
-        Global.TTS.My.MySettings.Default.updateAddress = address
+        Global.TTS.My.MySettings.Default("updateAddress") = address
         Return Ui.Answer(AddressOf form.CheckForSoftwareUpdatesToolStripMenuItem.PerformClick)
     End Function
 
@@ -16,6 +16,17 @@ Public Class UpdateCheckTests
         File.WriteAllText(versionFile, version & vbLf)
         Return New Uri(versionFile).AbsoluteUri
     End Function
+
+    <Fact>
+    Public Sub TheAddressOutlastsSavedSettings()
+        Ui.Run(Sub()
+                   Dim settings = Global.TTS.My.MySettings.Default
+                   settings("updateAddress") = Served("1.41")
+                   settings.Save()
+                   settings.Reload()
+                   Assert.Equal("http://localhost:8765/version.txt", settings.updateAddress)
+               End Sub)
+    End Sub
 
     <Fact>
     Public Sub AboutShowsTheVersion()

@@ -33,37 +33,28 @@ Namespace My
                 Me("strPosition") = value
             End Set
         End Property
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8765/version.txt")> _
-        Public Property updateAddress() As String
+        Public ReadOnly Property updateAddress() As String
             Get
                 Return CType(Me("updateAddress"), String)
             End Get
-            Set(ByVal value As String)
-                Me("updateAddress") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8765/books.html")> _
-        Public Property booksAddress() As String
+        Public ReadOnly Property booksAddress() As String
             Get
                 Return CType(Me("booksAddress"), String)
             End Get
-            Set(ByVal value As String)
-                Me("booksAddress") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8765/more.html")> _
-        Public Property booksAndMoreAddress() As String
+        Public ReadOnly Property booksAndMoreAddress() As String
             Get
                 Return CType(Me("booksAndMoreAddress"), String)
             End Get
-            Set(ByVal value As String)
-                Me("booksAndMoreAddress") = value
-            End Set
         End Property
     End Class
 
