@@ -363,7 +363,9 @@ PrintError:
 
     Private Sub PreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewToolStripMenuItem.Click, btnPrintPreview.Click
         On Error GoTo PrintError
+        Dim printer = PrintDocument1.PrintController
         PrintPreviewDialog.ShowDialog()
+        PrintDocument1.PrintController = printer ' Mono's preview leaves its own controller in place
         Exit Sub
 PrintError:
         ErrorHandling("PreviewToolStripMenuItem_Click")

@@ -37,6 +37,16 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub PrintingAfterThePreviewGoesToThePrinter()
+        Ui.Run(Sub()
+                   Dim form = Ui.MainForm()
+                   form.ReadText.Text = "hello world"
+                   Ui.Answer(AddressOf form.PreviewToolStripMenuItem.PerformClick)
+                   Assert.False(form.PrintDocument1.PrintController.IsPreview)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AShortTextPrintsOnOnePage()
         Ui.Run(Sub() Assert.Equal({11}, PageEnds("hello world")))
     End Sub
