@@ -3,7 +3,7 @@ Imports System.IO
 Public Class DocumentTests
 
     Private Shared Function Document(ByVal name As String, ByVal text As String) As String
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), name)
+        Dim path = IO.Path.Combine(Ui.Folder, name)
         File.WriteAllText(path, text)
         Return path
     End Function
@@ -44,7 +44,7 @@ Public Class DocumentTests
     Public Sub AMissingDocumentGivesFileNotFound()
         Ui.Run(Sub()
                    Dim form = Ui.MainForm()
-                   Dim missing = Path.Combine(Path.GetTempPath(), "missing.txt")
+                   Dim missing = Path.Combine(Ui.Folder, "missing.txt")
                    File.Delete(missing)
                    form.add_recent_document(missing)
                    Dim item = form.HistoryRecentDocuments.DropDownItems(form.HistoryRecentDocuments.DropDownItems.Count - 1)
@@ -76,8 +76,8 @@ Public Class DocumentTests
     Public Sub SavedTextAndRichTextOpenAgain()
         Ui.Run(Sub()
                    Dim form = Ui.MainForm()
-                   Dim plain = Path.Combine(Path.GetTempPath(), "saved.txt")
-                   Dim rich = Path.Combine(Path.GetTempPath(), "saved.rtf")
+                   Dim plain = Path.Combine(Ui.Folder, "saved.txt")
+                   Dim rich = Path.Combine(Ui.Folder, "saved.rtf")
                    File.Delete(plain)
                    File.Delete(rich)
                    form.ReadText.Text = "plain and bold"

@@ -59,7 +59,7 @@ Public Class SpeechTests
     Public Sub SpeakToFileWritesAWaveFile()
         Ui.Run(Sub()
                    Dim form = Ui.MainForm()
-                   Dim wave = Path.Combine(Path.GetTempPath(), "SpeakToFile.wav")
+                   Dim wave = Path.Combine(Ui.Folder, "SpeakToFile.wav")
                    File.Delete(wave)
                    form.ReadText.Text = "hello world"
                    form.SaveFileDialog1.FileName = wave

@@ -7,6 +7,12 @@ Imports System.Threading
 ''' dialogs that the code opens.
 ''' </summary>
 Module Ui
+    ''' <summary>
+    ''' The tests' files, in a folder of their own: Mono's file dialog can hang when its button is
+    ''' clicked while it still makes thumbnails of the images in the folder that it shows.
+    ''' </summary>
+    Public ReadOnly Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "TTS.Tests")).FullName
+
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private ReadOnly uiThread As Thread = StartThread()
 

@@ -12,7 +12,7 @@ Public Class UpdateCheckTests
     ''' The file: address of a version file that says version.
     ''' </summary>
     Private Shared Function Served(ByVal version As String) As String
-        Dim versionFile = Path.Combine(Path.GetTempPath(), "version.txt")
+        Dim versionFile = Path.Combine(Ui.Folder, "version.txt")
         File.WriteAllText(versionFile, version & vbLf)
         Return New Uri(versionFile).AbsoluteUri
     End Function
@@ -51,7 +51,7 @@ Public Class UpdateCheckTests
     <Fact>
     Public Sub AnUnreadableAddressIsReported()
         Ui.Run(Sub()
-                   Dim seen = Check(New Uri(Path.Combine(Path.GetTempPath(), "no-such-version.txt")).AbsoluteUri)
+                   Dim seen = Check(New Uri(Path.Combine(Ui.Folder, "no-such-version.txt")).AbsoluteUri)
                    Assert.Single(seen)
                    Assert.StartsWith("Software updates: The update address cannot be read: ", seen(0))
                End Sub)
