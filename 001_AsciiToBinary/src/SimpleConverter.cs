@@ -184,8 +184,8 @@ namespace AsciiToBinary
                 for (i = 1; i <= forEndB; i += 2)
                 {
                     // The "&H" prefix makes Val read the pair as hexadecimal, so "4A" becomes 74
-                    // ('J').
-                    dHex += Strings.ChrW((int)(Math.Round(Conversion.Val("&H" +
+                    // ('J'); Chr reads it as the code-page value that EnHex's Asc wrote.
+                    dHex += Strings.Chr((int)(Math.Round(Conversion.Val("&H" +
                     Strings.Mid(Data, (int)(Math.Round(i)), 2)))));
                 }
                 result = XCData;
@@ -292,10 +292,11 @@ namespace AsciiToBinary
 
         public object InsertHiddenRTF(string Text, string hiddenText)
         {
-            // The \v group marks hiddenText as hidden and \protect marks it protected; hiddenText
-            // is inserted as is, so braces or backslashes in it become RTF control text.
-            string result = "{\\rtf1\\ansi \\v\\protect " + hiddenText +
-            "\\protect0\\v0}" + Text;
+            // The \v group marks hiddenText as hidden and \protect marks it protected; Text follows
+            // the group, visible inside the document. Both are inserted as is, so braces or
+            // backslashes in them become RTF control text.
+            string result = "{\\rtf1\\ansi {\\v\\protect " + hiddenText +
+            "\\protect0\\v0}" + Text + "}";
             return result;
         }
     }

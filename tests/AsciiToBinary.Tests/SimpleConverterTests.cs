@@ -29,6 +29,7 @@ namespace AsciiToBinary.Tests
             string hex = converter.EnHex("J\n");
             Assert.Equal("4A0A", hex);
             Assert.Equal("J\n", converter.DeHex(hex));
+            Assert.Equal("5€ café", converter.DeHex(converter.EnHex("5€ café")));
         }
 
         [Fact]
@@ -62,7 +63,7 @@ namespace AsciiToBinary.Tests
         public void TTSFormatReversesAndInsertHiddenRTFHidesTheTextBeforeIt()
         {
             Assert.Equal("cba", converter.TTSFormat("abc"));
-            Assert.Equal("{\\rtf1\\ansi \\v\\protect secret\\protect0\\v0}text", converter.InsertHiddenRTF("text", "secret"));
+            Assert.Equal("{\\rtf1\\ansi {\\v\\protect secret\\protect0\\v0}text}", converter.InsertHiddenRTF("text", "secret"));
         }
     }
 }
