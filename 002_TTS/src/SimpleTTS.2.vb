@@ -18,9 +18,9 @@ Partial Public Class SimpleTTS
         iiposition = ReadText.SelectionStart
 
         Dim toInsert As String
-        ' Every insertion goes through the clipboard, so whatever the user had copied is discarded
-        ' here and replaced by the markup text.
-        Clipboard.Clear()
+        ' Every markup insertion goes through the clipboard, so whatever the user had copied is
+        ' discarded here and replaced by the markup text; CopyTextFromClipboard pastes it instead.
+        If NeedFunction <> "CopyTextFromClipboard" Then Clipboard.Clear()
 
         Select Case NeedFunction
 

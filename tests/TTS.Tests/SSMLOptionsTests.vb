@@ -47,6 +47,16 @@ Public Class SSMLOptionsTests
     End Sub
 
     <Fact>
+    Public Sub CopyTextFromClipboardPastesWhatTheUserCopied()
+        Ui.Run(Sub()
+                   Dim form = Editor("hello world", 6, 0)
+                   Clipboard.SetText("big ")
+                   form.SSMLOptions("CopyTextFromClipboard")
+                   Assert.Equal("hello big world", form.ReadText.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnUnknownStringChangesNothing()
         Ui.Run(Sub()
                    Dim form = Editor("hello world", 6, 5)
