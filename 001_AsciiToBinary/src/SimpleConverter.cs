@@ -12,34 +12,25 @@ namespace AsciiToBinary
     /// </summary>
     public class SimpleConverter
     {
-        private string _XCData;
         public SimpleConverter()
         {
-        }
-
-        private string XCData
-        {
-            get { return _XCData; }
-            set { _XCData = value; }
         }
 
         public object TextToBinary(string Text)
         {
             string result;
-            System.Text.StringBuilder sb = new
-            System.Text.StringBuilder();
+            StringBuilder sb = new StringBuilder();
             byte b;
             int i;
-            byte[] arrbytes = System.Text.Encoding.ASCII.GetBytes(Text);
+            byte[] arrbytes = Encoding.ASCII.GetBytes(Text);
             for (i = 0; i < arrbytes.Length; i++)
             {
                 b = arrbytes[i];
                 sb.Append(Convert.ToString(b, 2).PadLeft(8, '0'));
                 sb.Append(" ");
             }
-            // The length minus zero keeps the whole string, so the result ends with a space after
-            // the last byte.
-            result = sb.ToString().Substring(0, sb.ToString().Length - 0);
+            // The result ends with a space after the last byte.
+            result = sb.ToString();
             return result;
         }
 
@@ -59,7 +50,7 @@ namespace AsciiToBinary
             {
                 Bytes[i] = Convert.ToByte(ResultString.Substring(i * 8, 8), 2);
             }
-            Result = System.Text.Encoding.ASCII.GetString(Bytes);
+            Result = Encoding.ASCII.GetString(Bytes);
             return Result;
         }
 
@@ -67,7 +58,6 @@ namespace AsciiToBinary
         {
             string result;
             int Temp;
-            object ret;
             string ResultString = "";
             try
             {
@@ -75,21 +65,18 @@ namespace AsciiToBinary
                 {
                     // Each character becomes its character code times 1024, for example 'A' = 65
                     // gives 66560; TTSEncoder reverses this.
-                    Temp = Strings.Asc(Text.Substring(i, 1).ToString()) * 1024;
+                    Temp = Strings.Asc(Text.Substring(i, 1)) * 1024;
                     ResultString += Temp + " ";
                 }
-                result = ResultString.ToString().Substring(0,
-                ResultString.ToString().Length - 0);
-                ret = result;
+                result = ResultString;
             }
             catch (Exception ex)
             {
                 Interaction.MsgBox("I Cannot encrypt your text: \r\r" +
-                ex.Message, Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
+                ex.Message, MsgBoxStyle.OkOnly);
                 result = Text;
-                ret = result;
             }
-            return ret;
+            return result;
         }
 
         public object TTSEncoder(string Text)
@@ -98,7 +85,6 @@ namespace AsciiToBinary
             Array txtArray = Strings.Split(Text, " ", -1,
             CompareMethod.Binary);
             int Temp;
-            object ret;
             string ResultString = "";
             try
             {
@@ -113,35 +99,31 @@ namespace AsciiToBinary
                     // Decodes one number by dividing by 1024 and rounding to the nearest code, for
                     // example 104448 / 1024 = 102.
                     Temp = (int)(Math.Round(Conversion.Val(value) / 1024.0));
-                    ResultString += Strings.Chr(Temp).ToString();
+                    ResultString += Strings.Chr(Temp);
                 }
                 result = ResultString;
-                ret = result;
             }
             catch (Exception ex)
             {
                 Interaction.MsgBox("I cannot decrypt your text: \r\r" +
-                ex.Message, Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
+                ex.Message, MsgBoxStyle.OkOnly);
                 result = Text;
-                ret = result;
             }
-            return ret;
+            return result;
         }
 
         public string EnHex(string Data)
         {
-            String result;
-            double i;
-            System.Text.StringBuilder SB = new System.Text.StringBuilder();
-            Microsoft.VisualBasic.FileSystem.Reset();
+            string result;
+            int i;
+            StringBuilder SB = new StringBuilder();
+            FileSystem.Reset();
             try
             {
-                double forEndA =
-                Strings.Len(Data);
-                for (i = 1; i <= forEndA; i++)
+                for (i = 1; i <= Strings.Len(Data); i++)
                 {
                     string newHex =
-                    Conversion.Hex(Strings.Asc(Strings.Mid(Data, (int)(Math.Round(i)),
+                    Conversion.Hex(Strings.Asc(Strings.Mid(Data, i,
                     1)));
                     // Pads to two hex digits so DeHex can read fixed pairs; for example 10 gives
                     // "A", which becomes "0A".
@@ -151,14 +133,13 @@ namespace AsciiToBinary
                     }
                     SB.Append(newHex);
                 }
-                result = XCData;
-                Microsoft.VisualBasic.FileSystem.Reset();
+                FileSystem.Reset();
                 result = SB.ToString();
             }
             catch (Exception ex)
             {
                 Interaction.MsgBox("Cannot encrypt your document \r\r" +
-                ex.Message, Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
+                ex.Message, MsgBoxStyle.OkOnly);
                 result = Data;
             }
             return result;
@@ -166,10 +147,10 @@ namespace AsciiToBinary
 
         public string DeHex(string Data)
         {
-            String result;
-            double i;
+            string result;
+            int i;
             string dHex = "";
-            Microsoft.VisualBasic.FileSystem.Reset();
+            FileSystem.Reset();
             try
             {
                 // Empty or null input returns an empty string before any conversion is tried.
@@ -177,25 +158,22 @@ namespace AsciiToBinary
                 {
                     return string.Empty;
                 }
-                double forEndB =
-                Strings.Len(Data);
                 // Steps by two because EnHex writes exactly two digits per character; the indexes
                 // are 1-based for Mid.
-                for (i = 1; i <= forEndB; i += 2)
+                for (i = 1; i <= Strings.Len(Data); i += 2)
                 {
                     // The "&H" prefix makes Val read the pair as hexadecimal, so "4A" becomes 74
                     // ('J'); Chr reads it as the code-page value that EnHex's Asc wrote.
                     dHex += Strings.Chr((int)(Math.Round(Conversion.Val("&H" +
-                    Strings.Mid(Data, (int)(Math.Round(i)), 2)))));
+                    Strings.Mid(Data, i, 2)))));
                 }
-                result = XCData;
-                Microsoft.VisualBasic.FileSystem.Reset();
+                FileSystem.Reset();
                 result = dHex;
             }
             catch (Exception ex)
             {
                 Interaction.MsgBox("Cannot decrypt your document \r\r" +
-                ex.Message, Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
+                ex.Message, MsgBoxStyle.OkOnly);
                 result = Data;
             }
             return result;
@@ -210,7 +188,6 @@ namespace AsciiToBinary
         string defaultValue, int MinLength, int position, string errorMsG,
         bool CheckMinLenght)
         {
-            bool EqualityTest = true;
             bool GoodPass = false;
             // The same position value is used for both the X and Y coordinates of the input box.
             myValue = Interaction.InputBox(message, title, defaultValue, position, position);
@@ -219,7 +196,7 @@ namespace AsciiToBinary
                 if (myValue == "")
                 {
                     Interaction.MsgBox(errorMsG + "\r\r",
-                    Microsoft.VisualBasic.MsgBoxStyle.Exclamation);
+                    MsgBoxStyle.Exclamation);
                     GoodPass = false;
                 }
                 else
@@ -227,20 +204,20 @@ namespace AsciiToBinary
                     GoodPass = true;
                 }
             }
-            else if (CheckMinLenght == EqualityTest)
+            else
             {
                 if (myValue == "")
                 {
                     Interaction.MsgBox(errorMsG + " must at least contain " + MinLength +
                     " charachters.\r\r" + title,
-                    Microsoft.VisualBasic.MsgBoxStyle.Exclamation);
+                    MsgBoxStyle.Exclamation);
                     GoodPass = false;
                 }
                 else if (Strings.Len(myValue) < MinLength)
                 {
                     Interaction.MsgBox(errorMsG + " must at least contain " + MinLength +
                     " charachters.\r\r" + title,
-                    Microsoft.VisualBasic.MsgBoxStyle.Exclamation);
+                    MsgBoxStyle.Exclamation);
                     GoodPass = false;
                 }
                 else
@@ -267,27 +244,23 @@ namespace AsciiToBinary
             // Encodes this fixed word with the same times-1024 rule as TTSDecoder.
             string Text = "signature";
             int Temp;
-            object ret;
             string ResultString = "";
             try
             {
                 for (int i = 0; i <= Text.Length - 1; i += 1)
                 {
-                    Temp = Strings.Asc(Text.Substring(i, 1).ToString()) * 1024;
+                    Temp = Strings.Asc(Text.Substring(i, 1)) * 1024;
                     ResultString += Temp + " ";
                 }
-                result = ResultString.ToString().Substring(0,
-                ResultString.ToString().Length - 0);
-                ret = result;
+                result = ResultString;
             }
             catch (Exception ex)
             {
                 Interaction.MsgBox("I Cannot encrypt your text: \r\r" +
-                ex.Message, Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
+                ex.Message, MsgBoxStyle.OkOnly);
                 result = Text;
-                ret = result;
             }
-            return ret;
+            return result;
         }
 
         public object InsertHiddenRTF(string Text, string hiddenText)
