@@ -19,7 +19,6 @@ Public Class FindAndReplace
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim find As String = FindTXT.Text
-        Dim replace As String = ReplaceTXT.Text
         If FindTXT.Text = "" Then
             MsgBox("Find text cannot be empty.")
             Exit Sub

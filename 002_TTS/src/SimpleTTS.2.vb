@@ -14,9 +14,6 @@ Partial Public Class SimpleTTS
     ''' inserts the closing tag.
     ''' </summary>
     Sub SSMLOptions(ByVal NeedFunction As String)
-        Dim iiposition As Int32
-        iiposition = ReadText.SelectionStart
-
         Dim toInsert As String
         ' Every markup insertion goes through the clipboard, so whatever the user had copied is
         ' discarded here and replaced by the markup text; CopyTextFromClipboard pastes it instead.
@@ -328,11 +325,9 @@ Partial Public Class SimpleTTS
     End Sub
 
     Function GetFilenameFromPath(ByVal FullPath As String) As String
-        Dim FileName As String
         ' InStrRev gives 0 when there is no backslash, so Mid starts at 1 and the whole string
         ' comes back. Example: "C:\docs\a.txt" has its last backslash at 8, giving "a.txt".
-        FileName = Mid(FullPath, InStrRev(FullPath, "\") + 1, Len(FullPath))
-        GetFilenameFromPath = FileName
+        GetFilenameFromPath = Mid(FullPath, InStrRev(FullPath, "\") + 1, Len(FullPath))
     End Function
 
     Sub OpenHistory()
@@ -358,9 +353,8 @@ Partial Public Class SimpleTTS
                 ' documentIndex holds a one-element array with this entry's position in the
                 ' history.
                 currentDoc.documentIndex = {iPosition}
-                Dim tempdocument As recentDocuments = currentDoc
 
-                documentList.Add(tempdocument)
+                documentList.Add(currentDoc)
                 iPosition = iPosition + 1
 
             Next item
@@ -376,7 +370,7 @@ Partial Public Class SimpleTTS
         ' minute(s) 3 second(s)", and hours never appear.
         stopwatchTimer.Text = String.Format("{0} minute(s) {1} second(s)", timespan.Minutes, timespan.Seconds)
 
-        If stopwatch1.IsRunning = True Then
+        If stopwatch1.IsRunning Then
             Exit Sub
         Else
             ' A stopped stopwatch is zeroed after its last value is written to the label, so the
@@ -410,7 +404,7 @@ Partial Public Class SimpleTTS
         End If
     End Sub
 
-    Sub TTSTest()
+    Sub CreateVoice()
         Try
             If vox Is Nothing Then
                 ' vox is assigned before the voice is chosen. If choosing fails, later calls find
@@ -428,9 +422,9 @@ Partial Public Class SimpleTTS
         End Try
     End Sub
 
-    Sub display_recent_histroy()
+    Sub display_recent_history()
         Dim documentFilename As String
-        Dim foo As ToolStripMenuItem
+        Dim menuItem As ToolStripMenuItem
 
         For Each item As String In My.Settings.history
             documentFilename = item
@@ -438,14 +432,14 @@ Partial Public Class SimpleTTS
             ' Empty history entries get no menu item.
             If Len(documentFilename) > 0 Then
 
-                foo = New ToolStripMenuItem(documentFilename)
+                menuItem = New ToolStripMenuItem(documentFilename)
                 ' Tag holds the full history string for the click handler.
-                foo.Tag = documentFilename
+                menuItem.Tag = documentFilename
 
-                HistoryRecentDocuments.DropDownItems.Add(foo)
+                HistoryRecentDocuments.DropDownItems.Add(menuItem)
                 ' Nothing removes existing items first, so calling this again adds a second copy
                 ' of each entry.
-                AddHandler foo.Click, AddressOf HistoryRecentDocuments_Click
+                AddHandler menuItem.Click, AddressOf HistoryRecentDocuments_Click
             End If
 
         Next item
@@ -456,12 +450,12 @@ Partial Public Class SimpleTTS
     ''' There is no check for an empty or already listed doc, so callers must avoid duplicates.
     ''' </summary>
     Public Sub add_recent_document(ByVal doc As String)
-        Dim foo As New ToolStripMenuItem(doc)
-        foo.Tag = doc
+        Dim menuItem As New ToolStripMenuItem(doc)
+        menuItem.Tag = doc
 
-        Me.HistoryRecentDocuments.DropDownItems.Add(foo)
+        Me.HistoryRecentDocuments.DropDownItems.Add(menuItem)
 
-        AddHandler foo.Click, AddressOf HistoryRecentDocuments_Click
+        AddHandler menuItem.Click, AddressOf HistoryRecentDocuments_Click
 
     End Sub
 

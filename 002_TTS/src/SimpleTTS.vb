@@ -184,17 +184,17 @@ OpenError:
             cmbVoices.Items.Add(voices.Item(index).GetDescription())
         Next
         If cmbVoices.Items.Count > 0 Then cmbVoices.SelectedIndex = 0
-        display_recent_histroy()
+        display_recent_history()
         OpenHistory()
     End Sub
 
     ''' <summary>
-    ''' Silences the voice and has TTSTest build it anew with the voice chosen in cmbVoices.
+    ''' Silences the voice and has CreateVoice build it anew with the voice chosen in cmbVoices.
     ''' </summary>
     Sub ChooseVoice()
         vox.Speak("", SpeechVoiceSpeakFlags.SVSFPurgeBeforeSpeak)
         vox = Nothing
-        TTSTest()
+        CreateVoice()
     End Sub
 
     Private Sub StartTalking_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartTalking.Click

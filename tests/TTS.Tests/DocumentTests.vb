@@ -62,7 +62,7 @@ Public Class DocumentTests
                    settings.history.Add(Document("kept.txt", "kept"))
                    settings.history = settings.history
                    settings.Save()
-                   form.display_recent_histroy()
+                   form.display_recent_history()
                    form.OpenHistory()
                    form.ClearHistory.PerformClick()
                    settings.Reload()

@@ -42,12 +42,12 @@ Public Class SpeechTests
     End Sub
 
     <Fact>
-    Public Sub TTSTestWithNoVoiceChosenSaysSoAndKeepsAVoice()
+    Public Sub CreateVoiceWithNoVoiceChosenSaysSoAndKeepsAVoice()
         Ui.Run(Sub()
                    Dim form = Ui.MainForm()
                    form.cmbVoices.SelectedIndex = -1
                    form.vox = Nothing
-                   Dim seen = Ui.Answer(AddressOf form.TTSTest)
+                   Dim seen = Ui.Answer(AddressOf form.CreateVoice)
                    form.cmbVoices.SelectedIndex = 0
                    Assert.Single(seen)
                    Assert.EndsWith("Suggestion: try selecting another TTS voice", seen(0))
